@@ -43,6 +43,7 @@ Public Class Form1Tests
         runner.Join()
         RemoveHandler Application.Idle, closeStarted
         Assert.IsType(Of Form1)(started)
+        Assert.NotSame(form, started)
     End Sub
 
     ' Default inputs: 915 m/s, zero at 200 m, target 300 m, 1500 m, 5 °C, BC 0,495, 10 mm clicks.
