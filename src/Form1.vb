@@ -34,9 +34,9 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
 
-        ' Implicit String-to-Double conversion uses the current culture. Non-numeric text throws
-        ' here, before any output changes.
-        MOA = TextBox4.Text
+        ' A decimal comma, as in the default "0,495", or a point reads the same on any machine.
+        ' Non-numeric text throws here, before any output changes.
+        MOA = Double.Parse(TextBox4.Text.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
 
         cor = Math.Cos((Coseno.Value * Math.PI) / 180)
         ' Int truncates to whole ft/s. Band selection and the later X / v both use this truncated
@@ -44,9 +44,8 @@ Public Class Form1
         v = Int((NumericUpDown1.Value) * 3.281)               'velocita' metri al secondo (inizializazzione)
         al = (NumericUpDown4.Value) * 3.281                  'altitudine piedi
         tf = (NumericUpDown5.Value / 5) * 9 + 32      'temperatura gradi fahrenheit
-        ' Same culture rule as MOA: the default text "0,495" reads as 0.495 only where the comma
-        ' is the decimal separator.
-        c1 = TextBox9.Text                       'coeff.balistico *per avere risultati piu' aderenti agli specifici software
+        ' Read as MOA is, so the default text "0,495" is 0.495 on any machine.
+        c1 = Double.Parse(TextBox9.Text.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)    'coeff.balistico *per avere risultati piu' aderenti agli specifici software
         H = (NumericUpDown10.Value / 10)                         'altezza centro ottica mm divisi x 10
         g = (NumericUpDown7.Value)                                  'peso ogiva in grani
         t2 = (NumericUpDown6.Value)                     'distanza x taratura mirino metri
@@ -580,7 +579,7 @@ Public Class Form1
         v = Int((NumericUpDown1.Value) * 3.281)               'velocita' metri al secondo (inizializazzione)
         al = (NumericUpDown4.Value) * 3.281                  'altitudine piedi
         tf = (NumericUpDown5.Value / 5) * 9 + 32      'temperatura gradi fahrenheit
-        c1 = TextBox9.Text                       'coeff.balistico *per avere risultati piu' aderenti agli specifici software
+        c1 = Double.Parse(TextBox9.Text.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)    'coeff.balistico *per avere risultati piu' aderenti agli specifici software
         H = (NumericUpDown10.Value / 10)                         'altezza centro ottica mm divisi x 10
         g = (NumericUpDown7.Value)                                  'peso ogiva in grani
         t2 = (NumericUpDown6.Value)                     'distanza x taratura mirino metri

@@ -48,10 +48,15 @@ Public Class Form1Tests
 
     ' Default inputs: 915 m/s, zero at 200 m, target 300 m, 1500 m, 5 °C, BC 0,495, 10 mm clicks.
     ' Beyond the zero the correction is negative and the clicks positive: 19,1 cm / 3 cm = 6,3.
-    <Fact>
-    Public Sub CalcolaDefaultInputs()
+    ' On a machine with a decimal point the BC still reads as 0,495; results show with a point.
+    <Theory>
+    <InlineData("it-IT")>
+    <InlineData("en-US")>
+    Public Sub CalcolaDefaultInputs(ByVal culture As String)
+        Thread.CurrentThread.CurrentCulture = New CultureInfo(culture)
         Control("Button1").PerformClick()
-        Assert.Equal(New String() {"-19,1", "6,3", "300", "0", "0", "335", "755", "0,361"}, Outputs())
+        Assert.Equal(New String() {"-19,1", "6,3", "300", "0", "0", "335", "755", "0,361"},
+                     Outputs().Select(Function(text) text.Replace(".", ",")).ToArray())
     End Sub
 
     ' Slope 30°: TextBox6 = Int(cos 30° · 500) = 433 and the vertical correction is for that
@@ -78,7 +83,7 @@ Public Class Form1Tests
     <InlineData("TextBox9")>
     Public Sub CalcolaRejectsNonNumericText(ByVal field As String)
         Control(field).Text = "abc"
-        Assert.Throws(Of InvalidCastException)(Sub() Control("Button1").PerformClick())
+        Assert.Throws(Of FormatException)(Sub() Control("Button1").PerformClick())
         Assert.Equal(New String() {"0", "0", "0", "0", "0", "0", "0", "0"}, Outputs())
     End Sub
 
