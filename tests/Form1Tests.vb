@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Drives Form1 as the built program does: the real form, its controls found by name, its buttons
-''' clicked. The culture is Italian, as the program's default "0,495" needs a decimal comma.
+''' clicked. The culture is Italian, as the program was written for, so results show a decimal comma.
 ''' </summary>
 Public Class Form1Tests
     Implements IDisposable
